@@ -61,19 +61,16 @@ Friend Class PackageSelection
 		' may set PackageSelected. Checked is resolved late-bound on an Object, which needs Option
 		' Strict Off.
 		If eventSender.Checked Then
-			Dim Index As Short = UnityProL.GetIndex(eventSender)
 			'UPGRADE_WARNING: Couldn't resolve default property of object PackageSelected. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
 			PackageSelected = "L"
 		End If
 	End Sub
 	
 	''' <summary>
-	''' Same rule as UnityProL. Each array holds one button, so the index is always the one given in
-	''' SetIndex.
+	''' Same rule as UnityProL.
 	''' </summary>
 	Private Sub UnityProS_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles UnityProS.CheckedChanged
 		If eventSender.Checked Then
-			Dim Index As Short = UnityProS.GetIndex(eventSender)
 			'UPGRADE_WARNING: Couldn't resolve default property of object PackageSelected. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
 			PackageSelected = "S"
 		End If
@@ -81,7 +78,6 @@ Friend Class PackageSelection
 	
 	Private Sub UnityProM_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles UnityProM.CheckedChanged
 		If eventSender.Checked Then
-			Dim Index As Short = UnityProM.GetIndex(eventSender)
 			'UPGRADE_WARNING: Couldn't resolve default property of object PackageSelected. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
 			PackageSelected = "M"
 		End If
@@ -89,7 +85,6 @@ Friend Class PackageSelection
 	
 	Private Sub UnityProXL_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles UnityProXL.CheckedChanged
 		If eventSender.Checked Then
-			Dim Index As Short = UnityProXL.GetIndex(eventSender)
 			'UPGRADE_WARNING: Couldn't resolve default property of object PackageSelected. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
 			PackageSelected = "XL"
 		End If
@@ -97,7 +92,6 @@ Friend Class PackageSelection
 	
 	Private Sub UnityProXLS_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles UnityProXLS.CheckedChanged
 		If eventSender.Checked Then
-			Dim Index As Short = UnityProXLS.GetIndex(eventSender)
 			'UPGRADE_WARNING: Couldn't resolve default property of object PackageSelected. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
 			PackageSelected = "XLS"
 		End If

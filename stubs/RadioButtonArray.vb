@@ -1,12 +1,10 @@
 ' Stand-in for RadioButtonArray of the VB6 compatibility library (Microsoft.VisualBasic.Compatibility),
 ' which is not to be had here. It holds only the members that the package selection form calls:
-' each button is recorded with its index, and its CheckedChanged is handed on as the array's own.
+' each button's CheckedChanged is handed on as the array's own.
 Namespace Global.Microsoft.VisualBasic.Compatibility.VB6
 	Public Class RadioButtonArray
 		Inherits System.ComponentModel.Component
 		Implements System.ComponentModel.ISupportInitialize
-		
-		Private ReadOnly Indexes As New Dictionary(Of System.Windows.Forms.RadioButton, Short)
 		
 		Public Event CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
 		
@@ -22,13 +20,8 @@ Namespace Global.Microsoft.VisualBasic.Compatibility.VB6
 		End Sub
 		
 		Public Sub SetIndex(ByVal Button As System.Windows.Forms.RadioButton, ByVal Index As Short)
-			Indexes(Button) = Index
 			AddHandler Button.CheckedChanged, AddressOf Button_CheckedChanged
 		End Sub
-		
-		Public Function GetIndex(ByVal Button As System.Windows.Forms.RadioButton) As Short
-			Return Indexes(Button)
-		End Function
 		
 		Private Sub Button_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
 			RaiseEvent CheckedChanged(sender, e)
