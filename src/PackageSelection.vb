@@ -31,8 +31,8 @@ Friend Class PackageSelection
 	
 	Private Sub PackageSelection_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		' 27 is the Escape key, treated the same as Cancel.
-		If KeyAscii = 27 Then
+		' Escape is treated the same as Cancel.
+		If KeyAscii = System.Windows.Forms.Keys.Escape Then
 			'UPGRADE_WARNING: Couldn't resolve default property of object PackageSelectionCanceled. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
 			PackageSelectionCanceled = True
 			Me.Close()
